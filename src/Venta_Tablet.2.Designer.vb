@@ -1,0 +1,51 @@
+Partial Class Venta_Tablet
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtnumero As System.Windows.Forms.TextBox
+    Friend WithEvents txtmonto As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnpagareimprimir As System.Windows.Forms.Button
+    Friend WithEvents lbltotalapagar As System.Windows.Forms.Label
+    Friend WithEvents dtpfechasorteo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents cbxtiposorteo As System.Windows.Forms.ComboBox
+    Friend WithEvents dgv_numeros As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblmonto As System.Windows.Forms.Label
+    Friend WithEvents lblnumero As System.Windows.Forms.Label
+    Friend WithEvents lblsorteo As System.Windows.Forms.Label
+    Friend WithEvents lblcliente As System.Windows.Forms.Label
+    Friend WithEvents txtcliente As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LblMensajes As System.Windows.Forms.Label
+    Friend WithEvents lbltotalapagarformateado As System.Windows.Forms.Label
+    Friend WithEvents tecmenos As System.Windows.Forms.Button
+    Friend WithEvents dgv_ventas_sorteo As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_monto_ventas_sorteo As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents chk_imprimir As System.Windows.Forms.CheckBox
+    Friend WithEvents Numero As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Monto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgvdatos As DataGridView
+    Friend WithEvents btn_gallo_tapado As Button
+    Friend WithEvents btn_reportes As Button
+    Friend WithEvents pbx_imagen_papel As PictureBox
+    Friend WithEvents lbl_reven As Label
+    Friend WithEvents txt_montoreven As TextBox
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents lbl_monto_comision_sorteo As Label
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents dvg_ventas_reventados As DataGridView
+    Friend WithEvents Consulta As GroupBox
+    Friend WithEvents RadioButton2 As RadioButton
+    Friend WithEvents RadioButton1 As RadioButton
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents PictureBox4 As PictureBox
+End Class

@@ -1,0 +1,129 @@
+Imports System.Text.RegularExpressions
+
+Public Class copiar_de_whatsapp
+    Private conexion = New conexion_sqlite
+
+    Private Sub btn_txt_Click(sender As Object, e As EventArgs) Handles btn_txt.Click
+        Dim cadena As String = txt_whatsapp.Text
+        ' Line breaks become spaces so several bets on separate lines form one string. Double
+        ' spaces are collapsed in a single pass only.
+        Dim cad_numeros As String = cadena.Replace(vbCrLf, " ").Replace(vbCr, " ").Replace(vbLf, " ").Replace("  ", " ")
+        If cad_numeros.Equals("") Then
+            MessageBox.Show("Debe de Indicar un monto", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            Try
+                Dim es_reventado As String
+                Dim juega_triplex As String
+                ' ifnull yields 'n' when the draw type has no row. Later checks compare against
+                ' uppercase "S" only.
+                es_reventado = conexion.trae_valor("select ifnull((select es_reventado from tipossorteo where id=" + CLng(Venta_Tablet.cbxtiposorteo.SelectedValue).ToString + "),'n')")
+                juega_triplex = conexion.trae_valor("select ifnull((select juega_triplex from tipossorteo where id=" + CLng(Venta_Tablet.cbxtiposorteo.SelectedValue).ToString + "),'n')")
+                Dim regex As Regex
+                ' Example: "12 34 de 500 y 200 rev" gives numbers 12 and 34, amount 500, extra 200
+                ' and rev. IgnoreCase lets "y" and "REV" match.
+                Dim pattern As String = "(.*?) de (\d+)(?:\s+Y\s*(\d+))?\s*(rev)?" ' Patrón modificado
+                regex = New Regex(pattern, RegexOptions.IgnoreCase)
+                Dim matches As MatchCollection = regex.Matches(cad_numeros)
+
+                ' Text without " de " yields no matches, so nothing is added and the form still
+                ' closes.
+                For Each match As Match In matches
+                    Dim NumerosDeColumna As String() = match.Groups(1).Value.Trim().Split(" ")
+                    Dim MontoDeColumna As String = match.Groups(2).Value
+                    ' Group 3 holds the amount written after "Y". It is used as the extra-play
+                    ' amount.
+                    Dim tieneRango As Boolean = match.Groups(3).Success ' Verifica si la captura es para un rango
+                    Dim tieneReverse As Boolean = match.Groups(4).Success
+                    ' "TERM" anywhere in the number text switches to last-digit mode, and the last
+                    ' token is taken as that digit.
+                    If match.Groups(1).Value.Trim().ToUpper().Contains("TERM") Then
+                        Dim NumTerminal As String = NumerosDeColumna(NumerosDeColumna.Length - 1).Trim
+                        For i As Integer = 0 To 99
+                            Dim numero = i.ToString
+                            ' A non-numeric digit throws here. Calls already made for earlier
+                            ' matches are not undone.
+                            Dim Terminal = Integer.Parse(NumTerminal)
+
+                            If numero.Length = 1 Then
+                                numero = "0" + numero
+                            End If
+
+                            ' Terminal 5 selects 05, 15 … 95. A value above 9 selects none.
+                            If i Mod 10 = Terminal Then
+                                ' A rev bet on a draw type with neither option set is dropped
+                                ' without notice.
+                                If tieneReverse Then ' cuando se agrega un REV
+                                    If es_reventado = "S" OrElse juega_triplex = "S" Then
+                                        If tieneRango Then
+
+                                            ' Caso con rango "A AL B con monto"
+                                            Dim montoEnMedio = match.Groups(3).Value.Trim.Split(" ")(0)
+                                            Venta_Tablet.agregar_numeros(numero, MontoDeColumna, montoEnMedio)
+                                        Else
+                                            ' Without "Y" the extra play repeats the main amount,
+                                            ' e.g. "25 de 1000 rev" gives 1000 and 1000.
+                                            Venta_Tablet.agregar_numeros(numero, MontoDeColumna, MontoDeColumna)
+                                        End If
+                                    End If
+                                Else ' no tiene REV
+                                    ' "0" passes no extra-play amount.
+                                    Venta_Tablet.agregar_numeros(numero, MontoDeColumna, "0")
+
+                                End If
+
+                            End If
+                        Next
+                    Else ' Lógica para numeros
+                        ' Tokens are passed as they are, without checking that they are numbers.
+                        For Each numero In NumerosDeColumna
+
+                            If tieneReverse Then ' cuando se agrega un REV
+                                If es_reventado = "S" OrElse juega_triplex = "S" Then
+                                    If tieneRango Then
+                                        ' Caso con rango "A AL B con monto"
+                                        Dim montoEnMedio = match.Groups(3).Value.Trim.Split(" ")(0)
+                                        Venta_Tablet.agregar_numeros(numero, MontoDeColumna, montoEnMedio)
+                                    Else
+                                        Venta_Tablet.agregar_numeros(numero, MontoDeColumna, MontoDeColumna)
+                                    End If
+
+                                End If
+                            Else ' no tiene REV
+                                Venta_Tablet.agregar_numeros(numero, MontoDeColumna, "0")
+                            End If
+                        Next
+                    End If
+                Next
+                ' On any error the form stays open, so the text can be corrected and sent again.
+                Me.Close()
+            Catch ex As Exception
+                MessageBox.Show("error en el texto: " + ex.StackTrace, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
+        End If
+    End Sub
+
+    Private Sub copiar_de_whatsapp_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Try
+            ' Connect errors are ignored here and surface later inside the click handler's Try.
+            conexion.conectar()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub copiar_de_whatsapp_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Try
+            conexion.cerrar()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub copiar_de_whatsapp_Load(sender As Object, e As EventArgs) Handles Me.Load
+
+    End Sub
+
+    Private Sub txt_whatsapp_TextChanged(sender As Object, e As EventArgs) Handles txt_whatsapp.TextChanged
+
+    End Sub
+End Class
