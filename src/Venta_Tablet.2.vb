@@ -97,7 +97,7 @@ Partial Public Class Venta_Tablet
         txtcliente.Focus()
     End Sub
 
-    Private Sub llenarCbxTipoSorteo()
+    Private Sub llenarCbxTipoSorteo() Handles PictureBox1.Click
         Dim valores As New Dictionary(Of String, String)
         Dim consulta As New Dictionary(Of String, String)
         Dim datosSource As New ArrayList
@@ -118,6 +118,8 @@ Partial Public Class Venta_Tablet
             cbxtiposorteo.DataSource = New BindingSource(valores, Nothing)
             cbxtiposorteo.DisplayMember = "Value"
             cbxtiposorteo.ValueMember = "key"
+            ' The selection event ran while the value was still the whole pair; it runs again with the id.
+            cbxtiposorteo_SelectedIndexChanged(cbxtiposorteo, EventArgs.Empty)
             lbl_SorteoActual.Text = "Sorteo: " & cbxtiposorteo.Text
             lbl_SorteoActual.Visible = True
         Else
@@ -156,6 +158,8 @@ Partial Public Class Venta_Tablet
         cbxtiposorteo.DataSource = New BindingSource(valores, Nothing)
         cbxtiposorteo.DisplayMember = "Value"
         cbxtiposorteo.ValueMember = "key"
+        ' The selection event ran while the value was still the whole pair; it runs again with the id.
+        cbxtiposorteo_SelectedIndexChanged(cbxtiposorteo, EventArgs.Empty)
 
     End Sub
 
@@ -395,8 +399,8 @@ Partial Public Class Venta_Tablet
         Return Long.Parse(valor, System.Globalization.NumberStyles.Integer, System.Globalization.CultureInfo.InvariantCulture).ToString(System.Globalization.CultureInfo.InvariantCulture)
     End Function
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
-
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        anular_papel.Show()
     End Sub
 
     Private Sub txtmonto_Enter(sender As Object, e As EventArgs) Handles txtmonto.Enter
@@ -421,7 +425,7 @@ Partial Public Class Venta_Tablet
 
     End Sub
 
-    Private Sub VenderRangoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub VenderRangoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles venderrangos.Click
         opcionesventas.Show()
         ' Option 1 is a range sale: two boxes of at most 2 digits each.
         opcionesventas.opcion = 1
@@ -437,7 +441,7 @@ Partial Public Class Venta_Tablet
 
     End Sub
 
-    Private Sub VenderTerminaciónToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub VenderTerminaciónToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles venderterminaciones.Click
         opcionesventas.Show()
         ' Option 2 is an ending-digit sale: one box of 1 digit, with the second box hidden.
         opcionesventas.opcion = 2
@@ -450,7 +454,7 @@ Partial Public Class Venta_Tablet
         opcionesventas.TopMost = True
     End Sub
 
-    Private Sub ReimprimirÚltimoPapelToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ReimprimirÚltimoPapelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Reimprimir_ultimo_papel()
 
     End Sub
