@@ -11,10 +11,12 @@ Module Entorno
 
     ''' <summary>
     ''' A new working folder with ruta_BD.txt, ruta_reportes.txt (its folder made) and the
-    ''' database from tiempos.sql; the default Venta_Tablet is dropped so the next use starts anew.
+    ''' database from tiempos.sql; the forms still open are dropped, so each test starts anew.
     ''' </summary>
     Public Sub Preparar()
-        Global.SistemaTiempos.My.MyProject.Forms.Venta_Tablet = Nothing
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
         Carpeta = Path.Combine(Path.GetTempPath(), "tiempos_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(Carpeta, "respaldos"))
         Directory.SetCurrentDirectory(Carpeta)
@@ -74,4 +76,21 @@ Module Entorno
     Public Sub Tecla(control As Control, tecla As Keys)
         control.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New KeyEventArgs(tecla)})
     End Sub
+
+    ''' <summary>
+    ''' AES of AESCipher.crypto turned back into the text, with the key it holds.
+    ''' </summary>
+    Public Function Descifrar(base64 As String) As String
+        Using aes = System.Security.Cryptography.Aes.Create(), descifrador = aes.CreateDecryptor(AESCipher.crypto.clave, AESCipher.crypto.vector)
+            Dim datos As Byte() = Convert.FromBase64String(base64)
+            Return System.Text.Encoding.UTF8.GetString(descifrador.TransformFinalBlock(datos, 0, datos.Length))
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The number and amount of each row of the bet grid, as "07:500".
+    ''' </summary>
+    Public Function Filas(frm As Venta_Tablet) As String()
+        Return frm.dgv_numeros.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value & ":" & r.Cells(1).Value)).ToArray()
+    End Function
 End Module

@@ -1,0 +1,13 @@
+#!/bin/bash
+# Installs what SistemaTiempos needs on Debian (Mono with Windows Forms, libgdiplus, a virtual
+# display, SQLite) and starts the printer stand-in: CUPS with a queue "PDF" that writes each
+# printed ticket as a PDF into ~/PDF.
+set -e
+need=(mono-devel libmono-system-windows-forms4.0-cil libgdiplus xvfb xauth sqlite3 cups printer-driver-cups-pdf)
+if ! dpkg -s "${need[@]}" >/dev/null 2>&1; then
+    apt-get update -q
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -q "${need[@]}"
+fi
+pgrep -x cupsd >/dev/null || cupsd
+for i in $(seq 20); do lpstat -r >/dev/null 2>&1 && break; sleep 0.5; done
+lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd -E
