@@ -177,6 +177,6 @@ Partial Public Class Venta_Tablet
         pbx_imagen_papel.Visible = True
         Dim destino As String = File.ReadAllText(Directory.GetCurrentDirectory.ToString() & "\ruta_reportes.txt")
         Directory.CreateDirectory(destino)
-        imagen.Save(destino & "\Tiquete " & papelito & ".png", Imaging.ImageFormat.Png)
+        imagen.Save(Path.Combine(destino, "Tiquete " & papelito & ".png"), Imaging.ImageFormat.Png)
     End Sub
 End Class

@@ -144,4 +144,21 @@ Public Class FormulariosTests
         End While
         Assert.Equal(antes + 1, Directory.GetFiles(carpeta_pdf).Length)
     End Sub
+
+    <Fact>
+    Public Sub Rutas_de_base_de_datos_y_reportes_se_guardan_en_sus_archivos()
+        Entorno.Preparar()
+        Dim ruta_bd As Config_ruta = Global.SistemaTiempos.My.MyProject.Forms.Config_ruta
+        ruta_bd.Show()
+        Assert.Equal(Path.Combine(Carpeta, "tiempos.db"), ruta_bd.txt_ruta.Text)
+        ruta_bd.txt_ruta.Text = "otra.db"
+        ruta_bd.Button1.PerformClick()
+        Assert.Equal("otra.db", File.ReadAllText("ruta_BD.txt"))
+        Dim ruta_reportes As conf_ubic_repor = Global.SistemaTiempos.My.MyProject.Forms.conf_ubic_repor
+        ruta_reportes.Show()
+        Assert.Equal(Path.Combine(Carpeta, "respaldos"), ruta_reportes.txt_ruta.Text)
+        ruta_reportes.txt_ruta.Text = "copias"
+        ruta_reportes.Button1.PerformClick()
+        Assert.Equal("copias", File.ReadAllText("ruta_reportes.txt"))
+    End Sub
 End Class

@@ -4,6 +4,8 @@ Public Class InicioTests
     <Fact>
     Public Sub El_inicio_abre_la_ventana_con_los_sorteos_abiertos()
         Entorno.Preparar()
+        ' Only the draws open late stay listed, whatever the hour of the run.
+        Sql("update tipossorteo set hora_bloqueo='00:00:00' where id in (1, 2)")
         Sql("insert into ventatiemposenc(id, tiposorteo, fechadesorteo, estado, total) values(7, 3, date('now','localtime'), 'V', 500)")
         Sql("insert into ventatiemposdet values(7, 26, 500, 0)")
         Dim sorteos As New List(Of String)

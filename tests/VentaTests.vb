@@ -17,6 +17,34 @@ Public Class VentaTests
         Tecla(frm.txtnumero, Keys.Enter)
         Assert.Equal(2, frm.dgv_numeros.RowCount)
         Assert.Equal("Debe ingresar el monto y el número.", frm.LblMensajes.Text)
+        ' "X" takes the current row out.
+        frm.dgv_numeros.CurrentCell = frm.dgv_numeros.Rows(0).Cells(0)
+        frm.tecmenos.PerformClick()
+        Assert.Equal({"15:500"}, Filas(frm))
+    End Sub
+
+    <Fact>
+    Public Sub Gallo_tapado_agrega_un_numero_al_azar_con_el_monto()
+        Entorno.Preparar()
+        Dim frm = Ventana()
+        frm.btn_gallo_tapado.PerformClick()
+        Assert.Equal("Ingrese el monto.", frm.LblMensajes.Text)
+        frm.txtmonto.Text = "200"
+        frm.btn_gallo_tapado.PerformClick()
+        Dim fila = Assert.Single(Filas(frm))
+        Assert.Matches("^[0-9]{2}:200$", fila)
+    End Sub
+
+    <Fact>
+    Public Sub Consulta_no_ganador_dice_lo_vendido_del_numero()
+        Entorno.Preparar()
+        Sql("insert into ventatiemposenc(id, tiposorteo, fechadesorteo, estado, total) values(1, 3, date('now','localtime'), 'V', 1500), (2, 3, date('now','localtime'), 'A', 900)")
+        Sql("insert into ventatiemposdet values(1, 7, 1500, 0), (2, 7, 900, 0)")
+        Dim frm = Ventana()
+        frm.LblMensajes.Text = ""
+        frm.txtnumero.Text = "07"
+        frm.Button2.PerformClick()
+        Assert.Equal("Ventas Número 07 : ¢" & String.Format("{0:#,##0}", 1500) & Environment.NewLine, frm.LblMensajes.Text)
     End Sub
 
     <Fact>
@@ -52,6 +80,22 @@ Public Class VentaTests
         Assert.Contains("Tiquete N° " & papel, frm.LblMensajes.Text)
         Dim respaldo = File.ReadAllText(Path.Combine(Carpeta, "respaldos", "Sorteo del " & Date.Today.ToString("dd-MM-yyyy") & ".txt"))
         Assert.Equal("Tiquete N° " & papel & " | Sorteo: Noche | Fecha: " & Date.Today.ToString("yyyy-MM-dd") & " | Cliente: Contado | 07   ₡500 | 15   ₡300 | Total: ₡800" & Environment.NewLine, respaldo)
+    End Sub
+
+    <Fact>
+    Public Sub Imagen_vende_y_guarda_la_imagen_del_tiquete()
+        Entorno.Preparar()
+        Dim frm = Ventana()
+        frm.chk_imprimir.Checked = False
+        frm.agregar_numeros("07", "500", "0")
+        frm.btnpagareimagen.PerformClick()
+        Dim papel As String = Sql("select max(id) from ventatiemposenc")
+        Assert.Equal("500", Sql("select total from ventatiemposenc where id=" & papel))
+        Assert.True(File.Exists(Path.Combine(Carpeta, "respaldos", "Tiquete " & papel & ".png")))
+        Assert.Equal(frm.pbx_imagen_papel.Image.Size, Image.FromFile(Path.Combine(Carpeta, "respaldos", "Tiquete " & papel & ".png")).Size)
+        ' Copiar Tiquete puts the same ticket lines on the clipboard.
+        frm.Button3.PerformClick()
+        Assert.Equal("Tiquete N° " & papel & "|Sorteo: Noche|Fecha: " & Date.Today.ToString("yyyy-MM-dd") & "|Cliente: Contado|07   ₡500|Total: ₡500", Clipboard.GetText().Replace(Environment.NewLine, "|"))
     End Sub
 
     <Fact>
