@@ -76,8 +76,8 @@ Public Class procesa_numeros
                 If (CInt(numero) <= 99 And CInt(numero) >= 0) Then
 
                     ' Pads to two digits, so 7 becomes "07" and a bet of 500 is written as
-                    ' "500X07".
-                    If numero.Length < 2 Then
+                    ' "500X07". A row without an amount, blank cells included, is not padded.
+                    If montoint <> 0 AndAlso numero.Length < 2 Then
                         numero = "0" & numero
                     End If
 
@@ -109,7 +109,7 @@ Public Class procesa_numeros
                 monto = rango2.Value
                 Dim montoint As Integer = CInt(monto)
                 If (CInt(numero) <= 99 And CInt(numero) >= 0) Then
-                    If numero.Length < 2 Then
+                    If montoint <> 0 AndAlso numero.Length < 2 Then
                         numero = "0" & numero
                     End If
                     If CInt(monto) Then
@@ -138,7 +138,7 @@ Public Class procesa_numeros
                 Dim montoint As Integer = CInt(monto)
 
                 If (CInt(numero) <= 99 And CInt(numero) >= 0) Then
-                    If numero.Length < 2 Then
+                    If montoint <> 0 AndAlso numero.Length < 2 Then
                         numero = "0" & numero
                     End If
                     If CInt(monto) Then
@@ -214,7 +214,7 @@ Public Class procesa_numeros
                 Dim montoint As Integer = CInt(monto)
                 If (CInt(numero) <= 99 And CInt(numero) >= 0) Then
 
-                    If numero.Length < 2 Then
+                    If montoint <> 0 AndAlso numero.Length < 2 Then
                         numero = "0" & numero
                     End If
 

@@ -214,7 +214,7 @@ Partial Public Class Venta_Tablet
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Error al cargar el sorteo: " & ex.Message)
         End Try
     End Sub
 

@@ -5,12 +5,14 @@ Public Class copiar_de_whatsapp
 
     Private Sub btn_txt_Click(sender As Object, e As EventArgs) Handles btn_txt.Click
         Dim cadena As String = txt_whatsapp.Text
-        ' Line breaks become spaces so several bets on separate lines form one string. Double
-        ' spaces are collapsed in a single pass only.
-        Dim cad_numeros As String = cadena.Replace(vbCrLf, " ").Replace(vbCr, " ").Replace(vbLf, " ").Replace("  ", " ")
+        ' Line breaks become spaces so several bets on separate lines form one string. Each run
+        ' of spaces is collapsed to one.
+        Dim cad_numeros As String = Regex.Replace(cadena.Replace(vbCrLf, " ").Replace(vbCr, " ").Replace(vbLf, " "), " {2,}", " ")
         If cad_numeros.Equals("") Then
             MessageBox.Show("Debe de Indicar un monto", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
+            ' Rows of the list before this text; on an error only they stay.
+            Dim filas_antes As Integer = Venta_Tablet.dgv_numeros.RowCount
             Try
                 Dim es_reventado As String
                 Dim juega_triplex As String
@@ -40,8 +42,8 @@ Public Class copiar_de_whatsapp
                         Dim NumTerminal As String = NumerosDeColumna(NumerosDeColumna.Length - 1).Trim
                         For i As Integer = 0 To 99
                             Dim numero = i.ToString
-                            ' A non-numeric digit throws here. Calls already made for earlier
-                            ' matches are not undone.
+                            ' A non-numeric digit throws here. Rows already added for earlier
+                            ' matches are taken out again in the Catch below.
                             Dim Terminal = Integer.Parse(NumTerminal)
 
                             If numero.Length = 1 Then
@@ -97,6 +99,10 @@ Public Class copiar_de_whatsapp
                 ' On any error the form stays open, so the text can be corrected and sent again.
                 Me.Close()
             Catch ex As Exception
+                While Venta_Tablet.dgv_numeros.RowCount > filas_antes
+                    Venta_Tablet.dgv_numeros.Rows.RemoveAt(filas_antes)
+                End While
+                Venta_Tablet.lbltotalapagar.Text = Venta_Tablet.traetotalmonto()
                 MessageBox.Show("error en el texto: " + ex.StackTrace, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
@@ -104,10 +110,9 @@ Public Class copiar_de_whatsapp
 
     Private Sub copiar_de_whatsapp_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
-            ' Connect errors are ignored here and surface later inside the click handler's Try.
             conexion.conectar()
         Catch ex As Exception
-
+            MessageBox.Show("Error al conectar: " & ex.Message)
         End Try
     End Sub
 

@@ -67,6 +67,14 @@ Public Class FormulariosTests
         Assert.Equal(esperado, Descifrar(Resultado().datos))
         Assert.Equal(esperado, Resultado().txt_datos.Text)
         Assert.NotNull(Resultado().pbx_qr.Image)
+        textos = Procesar("simple", Sub(hoja)
+                                        hoja.Cells(2, 1).Value = 7
+                                        hoja.Cells(2, 2).Value = 500
+                                        hoja.Cells(4, 1).Value = 15
+                                        hoja.Cells(4, 2).Value = 300
+                                    End Sub)
+        Assert.Empty(textos)
+        Assert.Equal("Bazar" & Environment.NewLine & "Total a Pagar 800", Resultado().lbl_total.Text)
     End Sub
 
     <Fact>
@@ -84,6 +92,14 @@ Public Class FormulariosTests
         Assert.Empty(textos)
         Assert.Equal("Bazar" & Environment.NewLine & "Total a Pagar 600", Resultado().lbl_total.Text)
         Assert.Equal(String.Join(Environment.NewLine, {"Bazar", "Noche", "100X00", "200X34", "300X68", ""}), Descifrar(Resultado().datos))
+        textos = Procesar("3columnas", Sub(hoja)
+                                           For par = 0 To 2
+                                               hoja.Cells(5 + par, 2 * par + 1).Value = par * 34
+                                               hoja.Cells(5 + par, 2 * par + 2).Value = 100 * (par + 1)
+                                           Next
+                                       End Sub)
+        Assert.Empty(textos)
+        Assert.Equal("Bazar" & Environment.NewLine & "Total a Pagar 600", Resultado().lbl_total.Text)
     End Sub
 
     <Fact>
@@ -105,6 +121,9 @@ Public Class FormulariosTests
         frm.Button8.PerformClick()
         Dim whatsapp As copiar_de_whatsapp = Global.SistemaTiempos.My.MyProject.Forms.copiar_de_whatsapp
         Application.DoEvents()
+        whatsapp.txt_whatsapp.Text = "12 34 de 500 term x de 100"
+        Assert.Single(Mensajes(Sub() whatsapp.btn_txt.PerformClick()))
+        Assert.Empty(Filas(frm))
         whatsapp.txt_whatsapp.Text = "12 34 de 500"
         whatsapp.btn_txt.PerformClick()
         Assert.Equal({"12:500", "34:500"}, Filas(frm))
