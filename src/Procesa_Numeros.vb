@@ -23,7 +23,7 @@ Public Class procesa_numeros
     ''' Handles Shown, not Load, so the label and animation are on screen before the sheet is read.
     ''' tipo_excel must equal "simple" or "3columnas" exactly, case included.
     ''' </summary>
-    Private Sub Cargando_Numeros_Load(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub procesa_numeros_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         If tipo_excel.Equals("simple") Then
             procesa_excel_simple(ruta)
@@ -277,7 +277,7 @@ Public Class procesa_numeros
 
     End Sub
 
-    Private Sub Cargando_Numeros_Load_1(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub procesa_numeros_Load(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
 End Class

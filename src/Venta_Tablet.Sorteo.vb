@@ -375,10 +375,9 @@ Partial Public Class Venta_Tablet
     End Sub
 
     ''' <summary>
-    ''' This is wired to TextChanged. Text that is not an integer leaves the formatted label
-    ''' unchanged.
+    ''' Text that is not an integer leaves the formatted label unchanged.
     ''' </summary>
-    Private Sub lbltotalapagar_Click(sender As Object, e As EventArgs) Handles lbltotalapagar.TextChanged
+    Private Sub lbltotalapagar_TextChanged(sender As Object, e As EventArgs) Handles lbltotalapagar.TextChanged
         Try
             lbltotalapagarformateado.Text = "₡" & String.Format("{0:#,##0}", Integer.Parse(lbltotalapagar.Text))
 
@@ -425,7 +424,7 @@ Partial Public Class Venta_Tablet
 
     End Sub
 
-    Private Sub VenderRangoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles venderrangos.Click
+    Private Sub venderrangos_Click(sender As Object, e As EventArgs) Handles venderrangos.Click
         opcionesventas.Show()
         ' Option 1 is a range sale: two boxes of at most 2 digits each.
         opcionesventas.opcion = 1
@@ -441,7 +440,7 @@ Partial Public Class Venta_Tablet
 
     End Sub
 
-    Private Sub VenderTerminaciónToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles venderterminaciones.Click
+    Private Sub venderterminaciones_Click(sender As Object, e As EventArgs) Handles venderterminaciones.Click
         opcionesventas.Show()
         ' Option 2 is an ending-digit sale: one box of 1 digit, with the second box hidden.
         opcionesventas.opcion = 2
@@ -454,7 +453,7 @@ Partial Public Class Venta_Tablet
         opcionesventas.TopMost = True
     End Sub
 
-    Private Sub ReimprimirÚltimoPapelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Reimprimir_ultimo_papel()
 
     End Sub

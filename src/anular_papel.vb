@@ -1,6 +1,6 @@
 Public Class anular_papel
     Dim conexion As Object = New conexion_sqlite
-    Private Sub TextBox1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtmonto.KeyPress
+    Private Sub txtmonto_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtmonto.KeyPress
         ' Non-digit keys are discarded; control keys such as Backspace still pass.
         If Char.IsNumber(e.KeyChar) = False AndAlso Char.IsControl(e.KeyChar) = False Then
             e.KeyChar = ""

@@ -2,11 +2,7 @@ Imports System.IO
 
 Public Class conf_ubic_repor
 
-    ''' <summary>
-    ''' The handler is bound through Handles MyBase.Load, so it runs as this form's Load despite its
-    ''' name.
-    ''' </summary>
-    Private Sub Config_ruta_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub conf_ubic_repor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim Archivo As StreamReader
             ' Errors are only shown in a message, and the box keeps whatever text it had, possibly
