@@ -44,7 +44,7 @@ Public Class procesa_numeros
 
             ' Stays a bare new line only while no row has failed; the check before opening the
             ' results relies on that.
-            Dim quiebrelinea As String = Environment.NewLine & ""
+            Dim errores As String = Environment.NewLine & ""
             Dim ep As New ExcelPackage(New FileInfo(ruta))
             ' Open File
 
@@ -88,14 +88,14 @@ Public Class procesa_numeros
                         total = total + montoint
                     End If
                 Else
-                    quiebrelinea &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
+                    errores &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
 
                 End If
 
                 fila = fila + 1
                 If fila <= 38 Then GoTo 1110
             Catch e1 As Exception
-                quiebrelinea &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
+                errores &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
 
             End Try
             Try
@@ -117,12 +117,12 @@ Public Class procesa_numeros
                         total = total + montoint
                     End If
                 Else
-                    quiebrelinea &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
+                    errores &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
                 End If
                 fila = fila + 1
                 If fila <= 38 Then GoTo 1111
             Catch e2 As Exception
-                quiebrelinea &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
+                errores &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
             End Try
             Try
                 fila = 5
@@ -146,12 +146,12 @@ Public Class procesa_numeros
                         total = total + montoint
                     End If
                 Else
-                    quiebrelinea &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
+                    errores &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
                 End If
                 fila = fila + 1
                 If fila <= 36 Then GoTo 1112
             Catch e3 As Exception
-                quiebrelinea &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
+                errores &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
             End Try
 
             rango1 = Nothing
@@ -161,7 +161,7 @@ Public Class procesa_numeros
 
             ' Results open only when no row failed; otherwise every failed row is listed and
             ' nothing is passed on.
-            If quiebrelinea.Equals(Environment.NewLine & "") Then
+            If errores.Equals(Environment.NewLine & "") Then
                 Dim frm As New resultado_procesa_excel
                 frm.datos = AESCipher.crypto.encryptar(datos_QR)
                 frm.total = negocio & Environment.NewLine & "Total a Pagar " & total.ToString()
@@ -172,7 +172,7 @@ Public Class procesa_numeros
                 frm.sorteo = sorteo
                 frm.Show()
             Else
-                MessageBox.Show("Errores en el archivo: " & quiebrelinea)
+                MessageBox.Show("Errores en el archivo: " & errores)
             End If
 
             ' Closes in both outcomes; an exception caught below leaves this form open instead.
@@ -188,7 +188,7 @@ Public Class procesa_numeros
     ''' </summary>
     Public Sub procesa_excel_simple(ruta As String)
         Try
-            Dim quiebrelinea As String = Environment.NewLine & ""
+            Dim errores As String = Environment.NewLine & ""
             Dim ep As New ExcelPackage(New FileInfo(ruta))
             ' Open File
             Dim workSheet = ep.Workbook.Worksheets.Item(1)
@@ -223,7 +223,7 @@ Public Class procesa_numeros
                         total = total + montoint
                     End If
                 Else
-                    quiebrelinea &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
+                    errores &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
 
                 End If
 
@@ -233,14 +233,14 @@ Public Class procesa_numeros
                 ' an exception.
                 datos_QR &= "Monto Total: " & total.ToString
             Catch e1 As Exception
-                quiebrelinea &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
+                errores &= "no se puede procesar " & monto & " X " & numero & Environment.NewLine
 
             End Try
 
             ' Dispose the  
             ep.Dispose()
 
-            If quiebrelinea.Equals(Environment.NewLine & "") Then
+            If errores.Equals(Environment.NewLine & "") Then
                 Dim frm As New resultado_procesa_excel
                 frm.total = negocio & Environment.NewLine & "Total a Pagar " & total.ToString()
                 frm.datos = AESCipher.crypto.encryptar(datos_QR)
@@ -251,7 +251,7 @@ Public Class procesa_numeros
                 frm.sorteo = sorteo
                 frm.Show()
             Else
-                MessageBox.Show("Errores en el archivo: " & quiebrelinea)
+                MessageBox.Show("Errores en el archivo: " & errores)
             End If
             Me.Close()
         Catch ex As Exception

@@ -18,15 +18,15 @@ Public Class QRBSA
             ' field 7 adds number 07 with 500. Zero fields are skipped.
             For i = 0 To 594 Step 6
 
-                Dim numero As String = data.Substring(i, 6)
-                Dim numerotres As Integer = Convert.ToInt32(numero, 16)
-                If Not numerotres = 0 Then
+                Dim campo As String = data.Substring(i, 6)
+                Dim monto_numero As Integer = Convert.ToInt32(campo, 16)
+                If Not monto_numero = 0 Then
                     Try
                         Dim posicion As String = (i / 6).ToString
                         If posicion.Length() = 1 Then posicion = "0" & posicion
                         Dim rowNew As String() =
-                         {posicion, numerotres}
-                        If Not numerotres = 0 Then frm.dgv_numeros.Rows.Add(rowNew)
+                         {posicion, monto_numero}
+                        If Not monto_numero = 0 Then frm.dgv_numeros.Rows.Add(rowNew)
 
                     Catch ex As Exception
                     End Try

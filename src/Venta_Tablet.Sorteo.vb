@@ -463,12 +463,12 @@ Partial Public Class Venta_Tablet
         pDoc = New PrintDocument
         AddHandler pDoc.PrintPage, AddressOf Reimprimirpagina
 
-        Dim nombr_impr_prederteminada As String
+        Dim nombre_impresora As String
 
         ' The printer comes from the 'nombre_impre' row in configuracion. Reimprimirpagina draws
         ' the page.
-        nombr_impr_prederteminada = conexion.trae_valor("select parametros from configuracion where descripcion='nombre_impre'")
-        pDoc.PrinterSettings.PrinterName = nombr_impr_prederteminada
+        nombre_impresora = conexion.trae_valor("select parametros from configuracion where descripcion='nombre_impre'")
+        pDoc.PrinterSettings.PrinterName = nombre_impresora
 
         Try
 

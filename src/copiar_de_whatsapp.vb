@@ -23,7 +23,7 @@ Public Class copiar_de_whatsapp
                 Dim regex As Regex
                 ' Example: "12 34 de 500 y 200 rev" gives numbers 12 and 34, amount 500, extra 200
                 ' and rev. IgnoreCase lets "y" and "REV" match.
-                Dim pattern As String = "(.*?) de (\d+)(?:\s+Y\s*(\d+))?\s*(rev)?" ' Patrón modificado
+                Dim pattern As String = "(.*?) de (\d+)(?:\s+Y\s*(\d+))?\s*(rev)?"
                 regex = New Regex(pattern, RegexOptions.IgnoreCase)
                 Dim matches As MatchCollection = regex.Matches(cad_numeros)
 
@@ -34,8 +34,8 @@ Public Class copiar_de_whatsapp
                     Dim MontoDeColumna As String = match.Groups(2).Value
                     ' Group 3 holds the amount written after "Y". It is used as the extra-play
                     ' amount.
-                    Dim tieneRango As Boolean = match.Groups(3).Success ' Verifica si la captura es para un rango
-                    Dim tieneReverse As Boolean = match.Groups(4).Success
+                    Dim tieneMontoReventado As Boolean = match.Groups(3).Success
+                    Dim tieneRev As Boolean = match.Groups(4).Success
                     ' "TERM" anywhere in the number text switches to last-digit mode, and the last
                     ' token is taken as that digit.
                     If match.Groups(1).Value.Trim().ToUpper().Contains("TERM") Then
@@ -54,13 +54,13 @@ Public Class copiar_de_whatsapp
                             If i Mod 10 = Terminal Then
                                 ' A rev bet on a draw type with neither option set is dropped
                                 ' without notice.
-                                If tieneReverse Then ' cuando se agrega un REV
+                                If tieneRev Then ' cuando se agrega un REV
                                     If es_reventado = "S" OrElse juega_triplex = "S" Then
-                                        If tieneRango Then
+                                        If tieneMontoReventado Then
 
-                                            ' Caso con rango "A AL B con monto"
-                                            Dim montoEnMedio = match.Groups(3).Value.Trim.Split(" ")(0)
-                                            Venta_Tablet.agregar_numeros(numero, MontoDeColumna, montoEnMedio)
+                                            ' Caso "12 de 500 y 200 rev": 200 es el monto del reventado
+                                            Dim montoReventado = match.Groups(3).Value.Trim.Split(" ")(0)
+                                            Venta_Tablet.agregar_numeros(numero, MontoDeColumna, montoReventado)
                                         Else
                                             ' Without "Y" the extra play repeats the main amount,
                                             ' e.g. "25 de 1000 rev" gives 1000 and 1000.
@@ -79,12 +79,12 @@ Public Class copiar_de_whatsapp
                         ' Tokens are passed as they are, without checking that they are numbers.
                         For Each numero In NumerosDeColumna
 
-                            If tieneReverse Then ' cuando se agrega un REV
+                            If tieneRev Then ' cuando se agrega un REV
                                 If es_reventado = "S" OrElse juega_triplex = "S" Then
-                                    If tieneRango Then
-                                        ' Caso con rango "A AL B con monto"
-                                        Dim montoEnMedio = match.Groups(3).Value.Trim.Split(" ")(0)
-                                        Venta_Tablet.agregar_numeros(numero, MontoDeColumna, montoEnMedio)
+                                    If tieneMontoReventado Then
+                                        ' Caso "12 de 500 y 200 rev": 200 es el monto del reventado
+                                        Dim montoReventado = match.Groups(3).Value.Trim.Split(" ")(0)
+                                        Venta_Tablet.agregar_numeros(numero, MontoDeColumna, montoReventado)
                                     Else
                                         Venta_Tablet.agregar_numeros(numero, MontoDeColumna, MontoDeColumna)
                                     End If
