@@ -5,7 +5,7 @@ Public Class Config_ruta
         Dim Archivo As StreamReader
         ' The path file is read from the current working directory, and its whole content,
         ' including any line break, becomes the database path.
-        Archivo = File.OpenText(Directory.GetCurrentDirectory.ToString() + "\ruta_BD.txt")
+        Archivo = File.OpenText(Directory.GetCurrentDirectory() + "\ruta_BD.txt")
         txt_ruta.Text = Archivo.ReadToEnd()
         Archivo.Close()
     End Sub
@@ -13,7 +13,7 @@ Public Class Config_ruta
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' False overwrites the file, and Write adds no line break, so the file holds exactly the
         ' path shown.
-        Dim Archivo As New StreamWriter(Directory.GetCurrentDirectory.ToString() + "\ruta_BD.txt", False)
+        Dim Archivo As New StreamWriter(Directory.GetCurrentDirectory() + "\ruta_BD.txt", False)
         Archivo.Write(txt_ruta.Text)
         Archivo.Close()
         Me.Close()

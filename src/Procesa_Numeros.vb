@@ -44,7 +44,7 @@ Public Class procesa_numeros
 
             ' Stays a bare new line only while no row has failed; the check before opening the
             ' results relies on that.
-            Dim errores As String = Environment.NewLine & ""
+            Dim errores As String = Environment.NewLine
             Dim ep As New ExcelPackage(New FileInfo(ruta))
             ' Open File
 
@@ -81,9 +81,9 @@ Public Class procesa_numeros
                         numero = "0" & numero
                     End If
 
-                    ' A zero amount converts to False, so that row is skipped without being
-                    ' reported; any other amount, negative included, is added.
-                    If CInt(monto) Then
+                    ' A zero amount is skipped without being reported; any other amount,
+                    ' negative included, is added.
+                    If montoint <> 0 Then
                         datos_QR &= monto & "X" & numero & Environment.NewLine
                         total = total + montoint
                     End If
@@ -112,7 +112,7 @@ Public Class procesa_numeros
                     If montoint <> 0 AndAlso numero.Length < 2 Then
                         numero = "0" & numero
                     End If
-                    If CInt(monto) Then
+                    If montoint <> 0 Then
                         datos_QR &= monto & "X" & numero & Environment.NewLine
                         total = total + montoint
                     End If
@@ -141,7 +141,7 @@ Public Class procesa_numeros
                     If montoint <> 0 AndAlso numero.Length < 2 Then
                         numero = "0" & numero
                     End If
-                    If CInt(monto) Then
+                    If montoint <> 0 Then
                         datos_QR &= monto & "X" & numero & Environment.NewLine
                         total = total + montoint
                     End If
@@ -161,7 +161,7 @@ Public Class procesa_numeros
 
             ' Results open only when no row failed; otherwise every failed row is listed and
             ' nothing is passed on.
-            If errores.Equals(Environment.NewLine & "") Then
+            If errores.Equals(Environment.NewLine) Then
                 Dim frm As New resultado_procesa_excel
                 frm.datos = AESCipher.crypto.encryptar(datos_QR)
                 frm.total = negocio & Environment.NewLine & "Total a Pagar " & total.ToString()
@@ -188,7 +188,7 @@ Public Class procesa_numeros
     ''' </summary>
     Public Sub procesa_excel_simple(ruta As String)
         Try
-            Dim errores As String = Environment.NewLine & ""
+            Dim errores As String = Environment.NewLine
             Dim ep As New ExcelPackage(New FileInfo(ruta))
             ' Open File
             Dim workSheet = ep.Workbook.Worksheets.Item(1)
@@ -218,7 +218,7 @@ Public Class procesa_numeros
                         numero = "0" & numero
                     End If
 
-                    If CInt(monto) Then
+                    If montoint <> 0 Then
                         datos_QR &= monto & "X" & numero & Environment.NewLine
                         total = total + montoint
                     End If
@@ -240,7 +240,7 @@ Public Class procesa_numeros
             ' Dispose the  
             ep.Dispose()
 
-            If errores.Equals(Environment.NewLine & "") Then
+            If errores.Equals(Environment.NewLine) Then
                 Dim frm As New resultado_procesa_excel
                 frm.total = negocio & Environment.NewLine & "Total a Pagar " & total.ToString()
                 frm.datos = AESCipher.crypto.encryptar(datos_QR)

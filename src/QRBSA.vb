@@ -26,7 +26,7 @@ Public Class QRBSA
                         If posicion.Length() = 1 Then posicion = "0" & posicion
                         Dim rowNew As String() =
                          {posicion, monto_numero}
-                        If Not monto_numero = 0 Then frm.dgv_numeros.Rows.Add(rowNew)
+                        frm.dgv_numeros.Rows.Add(rowNew)
 
                     Catch ex As Exception
                     End Try

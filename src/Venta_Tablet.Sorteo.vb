@@ -100,17 +100,13 @@ Partial Public Class Venta_Tablet
     Private Sub llenarCbxTipoSorteo() Handles PictureBox1.Click
         Dim valores As New Dictionary(Of String, String)
         Dim consulta As New Dictionary(Of String, String)
-        Dim datosSource As New ArrayList
-        Dim columnas As New ArrayList
 
 
         ' This compares text, 'HH:MM:SS' against 'HH:MM'. At 12:55, '12:55:00' is still greater
         ' than '12:55', so that draw stays listed for its whole cutoff minute.
         consulta = conexion.trae_valores_dic("select id,descripcion from tipossorteo WHERE hora_bloqueo>strftime('%H:%M', 'now','localtime') order by id")
         For Each par As KeyValuePair(Of String, String) In consulta
-            Dim clave As String = par.Key
-            Dim valor As String = par.Value
-            valores.Add(clave, valor)
+            valores.Add(par.Key, par.Value)
         Next
         ' When no draw qualifies, the combo keeps whatever it had before and only a message is
         ' shown.
@@ -135,23 +131,17 @@ Partial Public Class Venta_Tablet
         Dim valores As New Dictionary(Of String, String)
         Dim consulta As New Dictionary(Of String, String)
         Dim consulta2 As New Dictionary(Of String, String)
-        Dim datosSource As New ArrayList
-        Dim columnas As New ArrayList
 
         ' literal_entero throws if id is not a plain integer.
         consulta = conexion.trae_valores_dic("select id,descripcion from tipossorteo where hora_bloqueo>strftime('%H:%M', 'now','localtime') AND id=" & literal_entero(id) & " order by id")
         For Each par As KeyValuePair(Of String, String) In consulta
-            Dim clave As String = par.Key
-            Dim valor As String = par.Value
-            valores.Add(clave, valor)
+            valores.Add(par.Key, par.Value)
         Next
 
 
         consulta2 = conexion.trae_valores_dic("select id,descripcion from tipossorteo where hora_bloqueo>strftime('%H:%M', 'now','localtime') AND id<>" & literal_entero(id) & " order by id")
         For Each par As KeyValuePair(Of String, String) In consulta2
-            Dim clave As String = par.Key
-            Dim valor As String = par.Value
-            valores.Add(clave, valor)
+            valores.Add(par.Key, par.Value)
         Next
 
 
@@ -205,7 +195,6 @@ Partial Public Class Venta_Tablet
 
             Else
                 txttiposorteo.Visible = False
-                txttiposorteo.Visible = False
                 dvg_ventas_reventados.Visible = False
 
                 dgvNumerosdos()
@@ -243,7 +232,7 @@ Partial Public Class Venta_Tablet
         Dim reader As StreamReader
         ' The backup folder is the full text of ruta_reportes.txt in the current directory. Errors
         ' reading it are not caught here.
-        reader = File.OpenText(Directory.GetCurrentDirectory.ToString() & "\ruta_reportes.txt")
+        reader = File.OpenText(Directory.GetCurrentDirectory() & "\ruta_reportes.txt")
 
         Dim Destino As String
         Destino = reader.ReadToEnd()
@@ -297,7 +286,6 @@ Partial Public Class Venta_Tablet
             If Not num_restringido.Equals("100") Then
                 Dim bloqueado As String
                 Dim monto_total_sorteo As Double
-                Dim monto_maximo_actual As Double
                 Dim monto_max As Double
                 Dim porcentaje_monto As Double
                 bloqueado = conexion.trae_valor("SELECT ifnull(bloquear,'N') from numsrestring where sorteo=" & cbxtiposorteo.SelectedValue.ToString() & " and numero=" & numero_sql)
@@ -308,7 +296,6 @@ Partial Public Class Venta_Tablet
 
                 porcentaje_monto = conexion.trae_valor("select ifnull(max(porcentaje),0) from numsrestring where sorteo=" & cbxtiposorteo.SelectedValue.ToString() & " and numero=" & numero_sql & " limit 1")
 
-                monto_maximo_actual = (monto_vendido * 100) / monto_total_sorteo
                 Dim monto_max_permitido As Double
                 ' A fixed montopermitido wins. When it is 0, the limit is a percentage of the
                 ' draw's total sales. Example: 10% of 50,000 gives 5,000.
@@ -324,7 +311,7 @@ Partial Public Class Venta_Tablet
                     ' Only numbers flagged 'S' are removed from the grid. An unflagged number over
                     ' its limit is left in place.
                     If bloqueado.Equals("S") Then
-                        MessageBox.Show("El numero " & numero & " está bloqueado, solo se permite vender " & Double.Parse(monto_max_permitido - monto_vendido).ToString)
+                        MessageBox.Show("El numero " & numero & " está bloqueado, solo se permite vender " & (monto_max_permitido - monto_vendido).ToString)
                         ' Rows are walked from the end so removals don't shift the rows still to
                         ' be checked. Every row whose first column matches is removed.
                         For i As Integer = dgv_numeros.RowCount - 1 To 0 Step -1
@@ -349,10 +336,7 @@ Partial Public Class Venta_Tablet
         End If
     End Sub
     Private Sub txtnumero_TextChanged(sender As Object, e As EventArgs) Handles txtnumero.TextChanged
-        Dim charsocadenas As String = "*1234567890"
-        If txtnumero.Text.Length = 0 Then
-            charsocadenas = "*1234567890"
-        Else
+        If txtnumero.Text.Length > 0 Then
             ' A leading '*' works like F10: it triggers the sale, then clears the box. The
             ' cleared, empty text does not trigger again.
             If txtnumero.Text.Substring(0, 1) = "*" Then

@@ -175,7 +175,7 @@ Partial Public Class Venta_Tablet
         End Using
         pbx_imagen_papel.Image = imagen
         pbx_imagen_papel.Visible = True
-        Dim destino As String = File.ReadAllText(Directory.GetCurrentDirectory.ToString() & "\ruta_reportes.txt")
+        Dim destino As String = File.ReadAllText(Directory.GetCurrentDirectory() & "\ruta_reportes.txt")
         Directory.CreateDirectory(destino)
         imagen.Save(Path.Combine(destino, "Tiquete " & papelito & ".png"), Imaging.ImageFormat.Png)
     End Sub

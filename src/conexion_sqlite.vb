@@ -13,7 +13,7 @@ Public Class conexion_sqlite
     ''' </summary>
     Public Sub conectar()
         cerrar()
-        Dim ruta As String = File.ReadAllText(Directory.GetCurrentDirectory.ToString() & "\ruta_BD.txt")
+        Dim ruta As String = File.ReadAllText(Directory.GetCurrentDirectory() & "\ruta_BD.txt")
         conexion = New SQLiteConnection("Data Source=" & ruta)
         conexion.Open()
     End Sub

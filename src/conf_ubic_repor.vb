@@ -7,7 +7,7 @@ Public Class conf_ubic_repor
             Dim Archivo As StreamReader
             ' Errors are only shown in a message, and the box keeps whatever text it had, possibly
             ' empty.
-            Archivo = File.OpenText(Directory.GetCurrentDirectory.ToString() + "\ruta_reportes.txt")
+            Archivo = File.OpenText(Directory.GetCurrentDirectory() + "\ruta_reportes.txt")
             txt_ruta.Text = Archivo.ReadToEnd()
             Archivo.Close()
         Catch ex As Exception
@@ -18,7 +18,7 @@ Public Class conf_ubic_repor
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
             ' The form closes only after the write succeeds, since Close sits inside the same Try.
-            Dim Archivo As New StreamWriter(Directory.GetCurrentDirectory.ToString() + "\ruta_reportes.txt", False)
+            Dim Archivo As New StreamWriter(Directory.GetCurrentDirectory() + "\ruta_reportes.txt", False)
             Archivo.Write(txt_ruta.Text)
             Archivo.Close()
             Me.Close()
