@@ -156,7 +156,7 @@ Public Class procesa_numeros
 
             rango1 = Nothing
 
-            ' Dispose the  
+            ' Dispose the package
             ep.Dispose()
 
             ' Results open only when no row failed; otherwise every failed row is listed and
@@ -237,7 +237,7 @@ Public Class procesa_numeros
 
             End Try
 
-            ' Dispose the  
+            ' Dispose the package
             ep.Dispose()
 
             If errores.Equals(Environment.NewLine) Then
